@@ -13,7 +13,11 @@ Public Class StartTest
                                    shown.Close()
                                End Sub
         timer.Start()
-        app.Run(New String() {"工程A.xls"})
+        Try
+            app.Run(New String() {"工程A.xls"})
+        Finally
+            timer.Dispose()
+        End Try
         Assert.IsType(Of WindowsApplication1.Form2)(shown)
         Assert.Equal("工程A.xls", fileName)
     End Sub
